@@ -90,6 +90,7 @@ Public Class Form1
 
     Private Sub PrimerDesplegable()
         ReDim Coincidencias1(0)
+        contador1 = 0
 
         MaxRows = ds.Tables("Preguntas").Rows.Count
         MaxKeywords = ds.Tables("Keywords").Rows.Count
@@ -126,6 +127,7 @@ Public Class Form1
 
     Private Sub SegundoDesplegable()
         ReDim Coincidencias2(0)
+        contador2 = 0
 
         MaxRows = ds.Tables("Preguntas").Rows.Count
         MaxKeywords = ds.Tables("Keywords").Rows.Count
@@ -156,6 +158,7 @@ Public Class Form1
 
     Private Sub TercerDesplegable()
         ReDim Coincidencias3(0)
+        contador3 = 0
 
         MaxRows = ds.Tables("Preguntas").Rows.Count
         MaxKeywords = ds.Tables("Keywords").Rows.Count
@@ -799,6 +802,31 @@ Public Class Form1
     End Sub
 
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
+        BorrarCampos()
+
+        cmbDesplegable1.Enabled = True
+        cmbDesplegable2.Enabled = True
+        cmbDesplegable3.Enabled = True
+        btnBuscar.Enabled = True
+        btnLimpiar.Enabled = True
+
+
+        btnAgregarImagen1.Visible = False
+        btnAgregarImagen2.Visible = False
+        btnAgregarImagen3.Visible = False
+        btnAgregarImagen4.Visible = False
+        btnAceptarNuevoCampo.Visible = False
+
+        btnCancelar.Visible = False
+
+        btnAñadir.Enabled = False
+        btnQuitar.Enabled = False
+
+        btnPrevio.Visible = True
+        btnNuevo.Visible = True
+        btnEditar.Visible = True
+        btnBorrar.Visible = True
+        btnSiguiente.Visible = True
 
     End Sub
 
