@@ -38,6 +38,10 @@ Public Class Form1
     Public newerArray() As String
     Public ArrayOrdenado() As String
     Private ListBoxKeywords As String
+    ' Set while a combo's handler removes its keyword from the other two. Under Mono, removing an
+    ' item that sits before a combo's pick raises that combo's SelectedIndexChanged on the item
+    ' before its pick, which the handlers must not act on.
+    Private QuitandoPalabras As Boolean
     Public inc As Integer
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -266,8 +270,8 @@ Public Class Form1
 
                 ' A row tagged with both keywords appears once per keyword, so after sorting its
                 ' index occurs twice in a row. Each equal adjacent pair records that row once in
-                ' Filas.
-                For i = 0 To UBound(ArrayOrdenado) - 1
+                ' Filas. The scan stops before the trailing empty slot, since Nothing minus "0" is 0.
+                For i = 0 To UBound(ArrayOrdenado) - 2
 
                     If ArrayOrdenado(j) - ArrayOrdenado(i) = 0 Then
 
@@ -303,9 +307,10 @@ Public Class Form1
 
                 j = 1
 
-                For i = 0 To UBound(ArrayOrdenado) - 1
+                For i = 0 To UBound(ArrayOrdenado) - 3
                     ' On an equal pair, i and j move on one more step so the next test checks for
-                    ' a third copy. Only rows tagged with all three keywords reach TresCombos.
+                    ' a third copy, which is never the trailing empty slot. Only rows tagged with
+                    ' all three keywords reach TresCombos.
                     If ArrayOrdenado(j) - ArrayOrdenado(i) = 0 Then
 
                         i = i + 1
@@ -382,6 +387,11 @@ Public Class Form1
 
                     MsgBox("No se han encontrado coincidencias")
 
+                ElseIf UBound(Filas) = 0 Then
+
+                    ' Each keyword has questions, but none has both.
+                    MsgBox("No se han encontrado coincidencias")
+
                 Else
 
                     NavigateRecordsContinuacion()
@@ -401,6 +411,10 @@ Public Class Form1
                     MsgBox("No se han encontrado coincidencias")
 
                 ElseIf cmbDesplegable3.Enabled = False And contador3 = 0 Then
+
+                    MsgBox("No se han encontrado coincidencias")
+
+                ElseIf UBound(TresCombos) = 0 Then
 
                     MsgBox("No se han encontrado coincidencias")
 
@@ -665,9 +679,12 @@ Public Class Form1
         ' Removing the picked keyword from the other combos keeps it from being picked twice. A
         ' repeated keyword would put each tagged row in the merged list twice, and the pair scan
         ' would then treat that row as matching both.
+        If QuitandoPalabras Then Exit Sub
+        QuitandoPalabras = True
         cmbDesplegable2.Items.Remove(cmbDesplegable1.SelectedItem)
 
         cmbDesplegable3.Items.Remove(cmbDesplegable1.SelectedItem)
+        QuitandoPalabras = False
 
         cmbDesplegable1.Enabled = False
 
@@ -678,9 +695,12 @@ Public Class Form1
     Private Sub cmbDesplegable2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDesplegable2.SelectedIndexChanged
 
 
+        If QuitandoPalabras Then Exit Sub
+        QuitandoPalabras = True
         cmbDesplegable1.Items.Remove(cmbDesplegable2.SelectedItem)
 
         cmbDesplegable3.Items.Remove(cmbDesplegable2.SelectedItem)
+        QuitandoPalabras = False
 
         cmbDesplegable2.Enabled = False
 
@@ -688,9 +708,12 @@ Public Class Form1
 
     Private Sub cmbDesplegable3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDesplegable3.SelectedIndexChanged
 
+        If QuitandoPalabras Then Exit Sub
+        QuitandoPalabras = True
         cmbDesplegable1.Items.Remove(cmbDesplegable3.SelectedItem)
 
         cmbDesplegable2.Items.Remove(cmbDesplegable3.SelectedItem)
+        QuitandoPalabras = False
 
         cmbDesplegable3.Enabled = False
 

@@ -70,6 +70,19 @@ Public Class BusquedaTests
     End Sub
 
     <Fact>
+    Public Sub LaSegundaPalabraQueVaJustoAntesDeLaPrimeraSeQueda()
+        form.cmbDesplegable1.SelectedItem = "Aritmetica"
+        form.cmbDesplegable2.SelectedItem = "Algebra"
+
+        Assert.Equal("Aritmetica", form.cmbDesplegable1.SelectedItem)
+        Assert.Equal("Algebra", form.cmbDesplegable2.SelectedItem)
+        Assert.Equal({"Estadistica", "Geometria", "Probabilidad"}, form.cmbDesplegable3.Items.Cast(Of String)())
+        Assert.Null(Buscar())
+        Assert.Equal("P2", form.txtEnunciado.Text)
+        Assert.Equal("No hay más preguntas", Mensaje(AddressOf form.btnSiguiente.PerformClick))
+    End Sub
+
+    <Fact>
     Public Sub SinPalabraClaveLoDice()
         Assert.Equal("Ninguna palabra clave seleccionada", Buscar())
         Assert.Equal("", form.txtEnunciado.Text)
@@ -98,6 +111,55 @@ Public Class BusquedaTests
             Assert.Null(combo.SelectedItem)
             Assert.True(combo.Enabled)
         Next
+    End Sub
+
+End Class
+
+' Two and three keywords that no question, or only the first one, holds together.
+Public Class BusquedaSinPreguntasComunesTests
+    Implements IDisposable
+
+    Private ReadOnly form As Form1
+
+    Public Sub New()
+        CrearBaseDeDatos({"P0", "Algebra,Estadistica,Geometria"}, {"P1", "Aritmetica"})
+        form = AbrirForm1()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+
+    Private Function Buscar(ByVal ParamArray palabras As String()) As String
+        Dim combos As ComboBox() = {form.cmbDesplegable1, form.cmbDesplegable2, form.cmbDesplegable3}
+        For k As Integer = 0 To palabras.Length - 1
+            combos(k).SelectedItem = palabras(k)
+        Next
+        Return Mensaje(AddressOf form.btnBuscar.PerformClick)
+    End Function
+
+    <Fact>
+    Public Sub DosOTresPalabrasSinPreguntaComunLoDicenYNoMuestranNinguna()
+        Assert.Equal("No se han encontrado coincidencias", Buscar("Algebra", "Aritmetica"))
+        Assert.Equal("", form.txtEnunciado.Text)
+
+        form.cmbDesplegable3.SelectedItem = "Geometria"
+        Assert.Equal("No se han encontrado coincidencias", Mensaje(AddressOf form.btnBuscar.PerformClick))
+        Assert.Equal("", form.txtEnunciado.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DosPalabrasQueSoloTieneLaPrimeraLaMuestranUnaVez()
+        Assert.Null(Buscar("Estadistica", "Geometria"))
+        Assert.Equal("P0", form.txtEnunciado.Text)
+        Assert.Equal("No hay más preguntas", Mensaje(AddressOf form.btnSiguiente.PerformClick))
+    End Sub
+
+    <Fact>
+    Public Sub TresPalabrasQueSoloTieneLaPrimeraLaMuestranUnaVez()
+        Assert.Null(Buscar("Algebra", "Estadistica", "Geometria"))
+        Assert.Equal("P0", form.txtEnunciado.Text)
+        Assert.Equal("No hay más preguntas", Mensaje(AddressOf form.btnSiguiente.PerformClick))
     End Sub
 
 End Class
