@@ -40,7 +40,8 @@ Public Class Form1
     Private ListBoxKeywords As String
     ' Set while a combo's handler removes its keyword from the other two. Under Mono, removing an
     ' item that sits before a combo's pick raises that combo's SelectedIndexChanged on the item
-    ' before its pick, which the handlers must not act on.
+    ' before its pick, which the handlers must not act on, and leaves that item's text shown, so
+    ' the handlers then show each combo's own pick again.
     Private QuitandoPalabras As Boolean
     Public inc As Integer
 
@@ -684,6 +685,8 @@ Public Class Form1
         cmbDesplegable2.Items.Remove(cmbDesplegable1.SelectedItem)
 
         cmbDesplegable3.Items.Remove(cmbDesplegable1.SelectedItem)
+        If cmbDesplegable2.SelectedItem Is Nothing = False Then cmbDesplegable2.Text = cmbDesplegable2.SelectedItem
+        If cmbDesplegable3.SelectedItem Is Nothing = False Then cmbDesplegable3.Text = cmbDesplegable3.SelectedItem
         QuitandoPalabras = False
 
         cmbDesplegable1.Enabled = False
@@ -700,6 +703,8 @@ Public Class Form1
         cmbDesplegable1.Items.Remove(cmbDesplegable2.SelectedItem)
 
         cmbDesplegable3.Items.Remove(cmbDesplegable2.SelectedItem)
+        If cmbDesplegable1.SelectedItem Is Nothing = False Then cmbDesplegable1.Text = cmbDesplegable1.SelectedItem
+        If cmbDesplegable3.SelectedItem Is Nothing = False Then cmbDesplegable3.Text = cmbDesplegable3.SelectedItem
         QuitandoPalabras = False
 
         cmbDesplegable2.Enabled = False
@@ -713,6 +718,8 @@ Public Class Form1
         cmbDesplegable1.Items.Remove(cmbDesplegable3.SelectedItem)
 
         cmbDesplegable2.Items.Remove(cmbDesplegable3.SelectedItem)
+        If cmbDesplegable1.SelectedItem Is Nothing = False Then cmbDesplegable1.Text = cmbDesplegable1.SelectedItem
+        If cmbDesplegable2.SelectedItem Is Nothing = False Then cmbDesplegable2.Text = cmbDesplegable2.SelectedItem
         QuitandoPalabras = False
 
         cmbDesplegable3.Enabled = False

@@ -76,6 +76,7 @@ Public Class BusquedaTests
 
         Assert.Equal("Aritmetica", form.cmbDesplegable1.SelectedItem)
         Assert.Equal("Algebra", form.cmbDesplegable2.SelectedItem)
+        Assert.Equal("Aritmetica", form.cmbDesplegable1.Text)
         Assert.Equal({"Estadistica", "Geometria", "Probabilidad"}, form.cmbDesplegable3.Items.Cast(Of String)())
         Assert.Null(Buscar())
         Assert.Equal("P2", form.txtEnunciado.Text)
