@@ -441,8 +441,14 @@ Public Class Form1
         txtDiscriminacion.Text = ds.Tables("Preguntas").Rows(inc)(11)
 
 
-        ' Status 1 selects Vigente; any other value selects Derogado.
-        If ds.Tables("Preguntas").Rows(inc)(9) = 1 Then
+        ' Status 1 selects Vigente; any other value selects Derogado. A question saved with
+        ' neither option checked has no status and shows neither.
+        If IsDBNull(ds.Tables("Preguntas").Rows(inc)(9)) Then
+
+            RadioButtonVigente.Checked = False
+            RadioButtonDerogado.Checked = False
+
+        ElseIf ds.Tables("Preguntas").Rows(inc)(9) = 1 Then
 
             RadioButtonVigente.Checked = True
 
@@ -736,6 +742,11 @@ Public Class Form1
         cmbDesplegable2.Enabled = True
         cmbDesplegable3.SelectedItem = Nothing
         cmbDesplegable3.Enabled = True
+        ' The picks took their keywords out of the other combos; all of them go back.
+        cmbDesplegable1.Items.Clear()
+        cmbDesplegable2.Items.Clear()
+        cmbDesplegable3.Items.Clear()
+        RellenarDesplegables()
     End Sub
 
     Private Sub btnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuevo.Click

@@ -54,6 +54,25 @@ Public Class NuevaPreguntaTests
     End Sub
 
     <Fact>
+    Public Sub UnaPreguntaGuardadaSinEstadoSeMuestraSinNingunoMarcado()
+        form.btnNuevo.PerformClick()
+        Seleccionar(form.lstIzquierda, "Algebra")
+        form.btnAñadir.PerformClick()
+        form.txtEnunciado.Text = "Sin estado"
+        form.txtDificultad.Text = "1"
+        form.txtDiscriminacion.Text = "1"
+        Mensaje(AddressOf form.btnAceptarNuevoCampo.PerformClick)
+
+        form.Close()
+        form = AbrirForm1()
+        form.cmbDesplegable1.SelectedItem = "Algebra"
+        form.btnBuscar.PerformClick()
+        form.btnSiguiente.PerformClick()
+        Assert.Equal("Sin estado", form.txtEnunciado.Text)
+        Assert.False(form.RadioButtonVigente.Checked Or form.RadioButtonDerogado.Checked)
+    End Sub
+
+    <Fact>
     Public Sub MoverSinPalabraSeleccionadaLoDice()
         form.btnNuevo.PerformClick()
 
