@@ -193,13 +193,7 @@ Public Class Form1
 
     Private Sub Unir3Arrays()
 
-        Dim z1 As Integer = Coincidencias1.Length - 1
-
-        Dim z2 As Integer = Coincidencias2.Length - 1
-
-        Dim z As Integer = (z1 + z2)
-
-        ReDim newArray(z)
+        ReDim newArray(Coincidencias1.Length - 1 + Coincidencias2.Length - 1)
 
         Coincidencias1.CopyTo(newArray, 0)
 
@@ -208,13 +202,7 @@ Public Class Form1
         ' length of 4 with only the last slot empty.
         Coincidencias2.CopyTo(newArray, Coincidencias1.Length - 1)
 
-        Dim z6 As Integer = newArray.Length - 1
-
-        Dim z3 As Integer = Coincidencias3.Length - 1
-
-        Dim z4 As Integer = (z6 + z3)
-
-        ReDim newerArray(z4)
+        ReDim newerArray(newArray.Length - 1 + Coincidencias3.Length - 1)
 
         newArray.CopyTo(newerArray, 0)
 
