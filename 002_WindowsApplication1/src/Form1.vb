@@ -774,8 +774,6 @@ Public Class Form1
         ' from the SELECT * FROM Preguntas the adapter was built with.
         Dim builder As New OleDb.OleDbCommandBuilder(da)
 
-        Dim ListBox(lstDerecha.Items.Count - 1) As String
-
 
         Dim NuevarRow As DataRow = ds.Tables("Preguntas").NewRow()
 
