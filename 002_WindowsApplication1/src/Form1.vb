@@ -20,7 +20,7 @@ Public Class Form1
     Public MaxKeywords As Integer
     Public Keywords As String
     Public i, j As Integer
-    Public aryTextFile() As String
+    Public aryKeywords() As String
     Public Coincidencias() As String
     Public contador1 As Integer = 0
     Public contador2 As Integer = 0
@@ -102,17 +102,17 @@ Public Class Form1
         Dim i, j As Integer
 
         For i = 0 To MaxRows - 1
-            ReDim aryTextFile(MaxKeywords)
+            ReDim aryKeywords(MaxKeywords)
             Keywords = ds.Tables("Preguntas").Rows(i)(13)
             ' Column 13 holds the question's keywords joined by commas. Tokens are compared
             ' exactly as split, so a space after a comma keeps that keyword from matching.
-            aryTextFile = Keywords.Split(",")
+            aryKeywords = Keywords.Split(",")
 
-            For j = 0 To UBound(aryTextFile)
+            For j = 0 To UBound(aryKeywords)
 
                 ' With no item picked, SelectedItem is Nothing. No split token equals it, so the
                 ' list stays at its single empty slot.
-                comparar = Object.Equals(aryTextFile(j), cmbDesplegable1.SelectedItem)
+                comparar = Object.Equals(aryKeywords(j), cmbDesplegable1.SelectedItem)
                 If comparar = True Then
 
                     ' Each list keeps one empty slot at its end: the match fills that slot and the
@@ -139,13 +139,13 @@ Public Class Form1
         Dim i, j As Integer
 
         For i = 0 To MaxRows - 1
-            ReDim aryTextFile(MaxKeywords)
+            ReDim aryKeywords(MaxKeywords)
             Keywords = ds.Tables("Preguntas").Rows(i)(13)
-            aryTextFile = Keywords.Split(",")
+            aryKeywords = Keywords.Split(",")
 
-            For j = 0 To UBound(aryTextFile)
+            For j = 0 To UBound(aryKeywords)
 
-                comparar = Object.Equals(aryTextFile(j), cmbDesplegable2.SelectedItem)
+                comparar = Object.Equals(aryKeywords(j), cmbDesplegable2.SelectedItem)
 
 
                 If comparar = True Then
@@ -170,13 +170,13 @@ Public Class Form1
         Dim i, j As Integer
 
         For i = 0 To MaxRows - 1
-            ReDim aryTextFile(MaxKeywords)
+            ReDim aryKeywords(MaxKeywords)
             Keywords = ds.Tables("Preguntas").Rows(i)(13)
-            aryTextFile = Keywords.Split(",")
+            aryKeywords = Keywords.Split(",")
 
-            For j = 0 To UBound(aryTextFile)
+            For j = 0 To UBound(aryKeywords)
 
-                comparar = Object.Equals(aryTextFile(j), cmbDesplegable3.SelectedItem)
+                comparar = Object.Equals(aryKeywords(j), cmbDesplegable3.SelectedItem)
 
                 If comparar = True Then
                     Coincidencias3(UBound(Coincidencias3)) = i
