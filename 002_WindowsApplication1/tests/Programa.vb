@@ -36,7 +36,7 @@ Friend Module Programa
         Return form
     End Function
 
-    ' The rows of TRI.mdb, read back from the file, as "column=value" joined by "|".
+    ' The rows of TRI.mdb, read back from the file, each with its values joined by "|".
     Friend Function LeerPreguntas(ByVal columnas As String) As List(Of String)
         Dim filas As New List(Of String)
         Using con As New SqliteConnection("Data Source=TRI.mdb")
